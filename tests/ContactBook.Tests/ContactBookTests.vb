@@ -131,7 +131,6 @@ Public Class ContactBookTests
         Assert.Equal("0700 222", back.Contacts.FindByID(-2).Mobile_no)
     End Sub
 
-#Disable Warning SYSLIB0011
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
@@ -146,7 +145,6 @@ Public Class ContactBookTests
         Assert.Equal(Dump(book), Dump(back))
         Assert.Equal("0700 222", back.Contacts.FindByID(-2).Mobile_no)
     End Sub
-#Enable Warning SYSLIB0011
 
     <Fact>
     Public Sub DescribesSchemaOnceToXmlContract()
